@@ -1,0 +1,3 @@
+Public Class aboutscreen
+
+End Class
