@@ -68,6 +68,8 @@ Partial Public Class maineditor
                 ' LoadFile with only a path reads the file as RTF. A file that is not valid RTF
                 ' throws, the Catch below ends the handler with no message, and the box keeps its
                 ' old contents.
+                ' Mono reads a file that is not RTF as plain text instead of throwing, hence this check.
+                If Not IO.File.ReadAllText(dlg.FileName).StartsWith("{\rtf") Then Exit Sub
                 maintextbox.LoadFile(dlg.FileName)
             End If
 
@@ -342,6 +344,24 @@ Partial Public Class maineditor
         ' This only turns bullets on for the paragraphs in the selection or at the caret. No menu
         ' item turns them off.
         maintextbox.SelectionBullet = True
+        BulletWhereNotKept()
+    End Sub
+
+    ''' <summary>
+    ''' Mono's RichTextBox keeps no bullets, so where SelectionBullet did not take, each paragraph of
+    ''' the selection starts with a bullet character instead.
+    ''' </summary>
+    Private Sub BulletWhereNotKept()
+        If maintextbox.SelectionBullet Then Return
+        Dim text As String = maintextbox.Text
+        Dim first As Integer = maintextbox.SelectionStart
+        Dim at As Integer = first + maintextbox.SelectionLength
+        Do
+            at = If(at = 0, 0, text.LastIndexOf(vbLf, at - 1) + 1)
+            maintextbox.Select(at, 0)
+            maintextbox.SelectedText = ChrW(8226) & " "
+            at -= 1
+        Loop While at >= first
     End Sub
 
     Private Sub RffToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
@@ -483,6 +503,7 @@ Partial Public Class maineditor
             If p.ShowDialog = Windows.Forms.DialogResult.OK Then
 
                 ' LoadFile with only a path reads the file as RTF and replaces the whole contents.
+                If Not IO.File.ReadAllText(p.FileName).StartsWith("{\rtf") Then Exit Sub
                 maintextbox.LoadFile(p.FileName)
 
             End If
@@ -569,6 +590,7 @@ Partial Public Class maineditor
     Private Sub BulletPointToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles BulletPointToolStripMenuItem1.Click
 
         maintextbox.SelectionBullet = True
+        BulletWhereNotKept()
 
     End Sub
 
@@ -794,7 +816,7 @@ Partial Public Class maineditor
         ApperanceToolStripMenuItem1.ForeColor = Color.White
         ToolsToolStripMenuItem1.ForeColor = Color.White
         HelpToolStripMenuItem.ForeColor = Color.White
-        DicktationToolStripMenuItem.ForeColor = Color.White
+        DictationToolStripMenuItem.ForeColor = Color.White
 
         BlackDefaultToolStripMenuItem.Checked = True
         BlueToolStripMenuItem.Checked = False
