@@ -1,0 +1,36 @@
+Public Class FormatTests
+    Inherits EditorTest
+
+    <Fact>
+    Sub SizeAndFontInEitherMenuSetsTheFontOfTheWholeBox()
+        For Each item In {editor.FontToolStripMenuItem, editor.SizeAndFontToolStripMenuItem}
+            Dim size = editor.maintextbox.Font.Size + 4
+            Answer("OK", Sub(d) DialogOf(Of FontDialog)(d).Font = New Font(FontFamily.GenericMonospace, size))
+            item.PerformClick()
+            Assert.Equal(size, editor.maintextbox.Font.Size)
+        Next
+    End Sub
+
+    <Fact>
+    Sub TextColourInEitherMenuColoursTheWholeTextAndCancelKeepsIt()
+        For Each item In {editor.ColourToolStripMenuItem, editor.TextColourToolStripMenuItem}
+            editor.maintextbox.ForeColor = Color.Black
+            Answer("OK", Sub(d) DialogOf(Of ColorDialog)(d).Color = Color.Red)
+            item.PerformClick()
+            Assert.Equal(Color.Red.ToArgb(), editor.maintextbox.ForeColor.ToArgb())
+            Answer("Cancel", Sub(d) DialogOf(Of ColorDialog)(d).Color = Color.Blue)
+            item.PerformClick()
+            Assert.Equal(Color.Red.ToArgb(), editor.maintextbox.ForeColor.ToArgb())
+        Next
+    End Sub
+
+    <Fact>
+    Sub BackgroundColourInEitherMenuColoursTheBox()
+        For Each item In {editor.BackgroundColourToolStripMenuItem, editor.BackgroundColourToolStripMenuItem1}
+            editor.maintextbox.BackColor = Color.White
+            Answer("OK", Sub(d) DialogOf(Of ColorDialog)(d).Color = Color.Yellow)
+            item.PerformClick()
+            Assert.Equal(Color.Yellow.ToArgb(), editor.maintextbox.BackColor.ToArgb())
+        Next
+    End Sub
+End Class
