@@ -108,23 +108,23 @@ Partial Public Class maineditor
         End
     End Sub
 
-    Private Sub UndoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UndoToolStripMenuItem.Click
+    Private Sub UndoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UndoToolStripMenuItem.Click, I2orpToolStripMenuItem.Click
         maintextbox.Undo()
     End Sub
 
-    Private Sub RedoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RedoToolStripMenuItem.Click
+    Private Sub RedoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RedoToolStripMenuItem.Click, RedoToolStripMenuItem2.Click
         maintextbox.Redo()
     End Sub
 
-    Private Sub CutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CutToolStripMenuItem.Click
+    Private Sub CutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CutToolStripMenuItem.Click, CutToolStripMenuItem2.Click
         maintextbox.Cut()
     End Sub
 
-    Private Sub CopyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToolStripMenuItem.Click
+    Private Sub CopyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToolStripMenuItem.Click, CopyToolStripMenuItem2.Click
         maintextbox.Copy()
     End Sub
 
-    Private Sub PasteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem.Click
+    Private Sub PasteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripMenuItem.Click, PasteToolStripMenuItem2.Click
         maintextbox.Paste()
     End Sub
 
@@ -140,7 +140,7 @@ Partial Public Class maineditor
     ''' <summary>
     ''' Font is set on the whole box, not the selection, so every character takes the chosen font.
     ''' </summary>
-    Private Sub FontToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontToolStripMenuItem.Click
+    Private Sub FontToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontToolStripMenuItem.Click, FontToolStripMenuItem1.Click
         Try
             Dim dlg As New FontDialog()
             ' The dialog is seeded with the current font so it opens showing what is in use.
@@ -155,7 +155,7 @@ Partial Public Class maineditor
         End Try
     End Sub
 
-    Private Sub ColourToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ColourToolStripMenuItem.Click
+    Private Sub ColourToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ColourToolStripMenuItem.Click, TextColourToolStripMenuItem1.Click
         Try
             Dim dlg As New ColorDialog()
             ' The dialog is seeded with the current colour. As with Font, ForeColor applies to all
@@ -230,7 +230,7 @@ Partial Public Class maineditor
         aboutscreen.Show()
     End Sub
 
-    Private Sub FullScreenToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles FullScreenToolStripMenuItem.Click
+    Private Sub FullScreenToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles FullScreenToolStripMenuItem.Click, FullScreenToolStripMenuItem1.Click
 
         ' The Checked state of this item is the only record of full-screen mode, so the toggle
         ' depends on nothing else changing it.
@@ -277,7 +277,7 @@ Partial Public Class maineditor
         Standardmenu.Dock = DockStyle.Right
     End Sub
 
-    Private Sub RichTextBox1_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub RichTextBox1_TextChanged(sender As System.Object, e As System.EventArgs) Handles maintextbox.TextChanged
 
     End Sub
 
@@ -389,7 +389,7 @@ Partial Public Class maineditor
     ''' The menus are hidden and disabled together, so the one not shown takes no input. Show and
     ''' Enabled are set on the other to bring it back.
     ''' </summary>
-    Private Sub ClassicToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ClassicToolStripMenuItem.Click
+    Private Sub ClassicToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ClassicToolStripMenuItem.Click, ClassicToolStripMenuItem2.Click
 
         Standardmenu.Hide()
         Standardmenu.Enabled = False
@@ -401,7 +401,7 @@ Partial Public Class maineditor
     ''' <summary>
     ''' Reverse of ClassicToolStripMenuItem_Click; keep the two in step.
     ''' </summary>
-    Private Sub StandardToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles StandardToolStripMenuItem1.Click
+    Private Sub StandardToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles StandardToolStripMenuItem1.Click, StandardToolStripMenuItem3.Click, StandardToolStripMenuItem.Click
 
         classicmenu.Hide()
         classicmenu.Enabled = False

@@ -23,13 +23,16 @@ Public Class AppearanceTests
     End Sub
 
     <Fact>
-    Sub MenuModeSwitchesToClassicAndBack()
-        editor.ClassicToolStripMenuItem.PerformClick()
-        Assert.False(editor.Standardmenu.Visible)
-        Assert.True(editor.classicmenu.Visible And editor.classicmenu.Enabled)
-        editor.StandardToolStripMenuItem1.PerformClick()
-        Assert.True(editor.Standardmenu.Visible And editor.Standardmenu.Enabled)
-        Assert.False(editor.classicmenu.Visible)
+    Sub MenuModeInTheMenusAndInTheirRightClickMenusSwitchesToClassicAndBack()
+        For Each items In {New ToolStripMenuItem() {editor.ClassicToolStripMenuItem, editor.StandardToolStripMenuItem1},
+                           New ToolStripMenuItem() {editor.ClassicToolStripMenuItem2, editor.StandardToolStripMenuItem3}}
+            items(0).PerformClick()
+            Assert.False(editor.Standardmenu.Visible)
+            Assert.True(editor.classicmenu.Visible And editor.classicmenu.Enabled)
+            items(1).PerformClick()
+            Assert.True(editor.Standardmenu.Visible And editor.Standardmenu.Enabled)
+            Assert.False(editor.classicmenu.Visible)
+        Next
     End Sub
 
     <Fact>
@@ -63,12 +66,14 @@ Public Class AppearanceTests
     End Sub
 
     <Fact>
-    Sub FullScreenTogglesBorderlessFullScreen()
-        editor.FullScreenToolStripMenuItem.PerformClick()
-        Assert.Equal(FormBorderStyle.None, editor.FormBorderStyle)
-        Assert.True(editor.TopMost And editor.FullScreenToolStripMenuItem.Checked)
-        editor.FullScreenToolStripMenuItem.PerformClick()
-        Assert.Equal(FormBorderStyle.Sizable, editor.FormBorderStyle)
-        Assert.False(editor.TopMost Or editor.FullScreenToolStripMenuItem.Checked)
+    Sub FullScreenInEitherMenuTogglesBorderlessFullScreenAndBack()
+        For Each item In {editor.FullScreenToolStripMenuItem, editor.FullScreenToolStripMenuItem1}
+            item.PerformClick()
+            Assert.Equal(FormBorderStyle.None, editor.FormBorderStyle)
+            Assert.True(editor.TopMost And editor.FullScreenToolStripMenuItem.Checked)
+            item.PerformClick()
+            Assert.Equal(FormBorderStyle.Sizable, editor.FormBorderStyle)
+            Assert.False(editor.TopMost Or editor.FullScreenToolStripMenuItem.Checked)
+        Next
     End Sub
 End Class

@@ -2,10 +2,11 @@ Public Class EditTests
     Inherits EditorTest
 
     <Fact>
-    Sub UndoAndRedoInEitherMenu()
+    Sub UndoAndRedoInEitherMenuAndTheRightClickMenu()
         Dim box = editor.maintextbox
         For Each items In {New ToolStripMenuItem() {editor.UndoToolStripMenuItem, editor.RedoToolStripMenuItem},
-                           New ToolStripMenuItem() {editor.UndoToolStripMenuItem1, editor.RedoToolStripMenuItem1}}
+                           New ToolStripMenuItem() {editor.UndoToolStripMenuItem1, editor.RedoToolStripMenuItem1},
+                           New ToolStripMenuItem() {editor.I2orpToolStripMenuItem, editor.RedoToolStripMenuItem2}}
             box.Clear()
             box.ClearUndo()
             box.SelectedText = "typed"
@@ -17,10 +18,11 @@ Public Class EditTests
     End Sub
 
     <Fact>
-    Sub CutCopyAndPasteInEitherMenu()
+    Sub CutCopyAndPasteInEitherMenuAndTheRightClickMenu()
         Dim box = editor.maintextbox
         For Each items In {New ToolStripMenuItem() {editor.CutToolStripMenuItem, editor.CopyToolStripMenuItem, editor.PasteToolStripMenuItem},
-                           New ToolStripMenuItem() {editor.CutToolStripMenuItem1, editor.CopyToolStripMenuItem1, editor.PasteToolStripMenuItem1}}
+                           New ToolStripMenuItem() {editor.CutToolStripMenuItem1, editor.CopyToolStripMenuItem1, editor.PasteToolStripMenuItem1},
+                           New ToolStripMenuItem() {editor.CutToolStripMenuItem2, editor.CopyToolStripMenuItem2, editor.PasteToolStripMenuItem2}}
             box.Text = "one two"
             box.Select(0, 4)
             items(0).PerformClick()

@@ -2,8 +2,8 @@ Public Class FormatTests
     Inherits EditorTest
 
     <Fact>
-    Sub SizeAndFontInEitherMenuSetsTheFontOfTheWholeBox()
-        For Each item In {editor.FontToolStripMenuItem, editor.SizeAndFontToolStripMenuItem}
+    Sub SizeAndFontInEitherMenuAndTheRightClickMenuSetsTheFontOfTheWholeBox()
+        For Each item In {editor.FontToolStripMenuItem, editor.SizeAndFontToolStripMenuItem, editor.FontToolStripMenuItem1}
             Dim size = editor.maintextbox.Font.Size + 4
             Answer("OK", Sub(d) DialogOf(Of FontDialog)(d).Font = New Font(FontFamily.GenericMonospace, size))
             item.PerformClick()
@@ -12,8 +12,8 @@ Public Class FormatTests
     End Sub
 
     <Fact>
-    Sub TextColourInEitherMenuColoursTheWholeTextAndCancelKeepsIt()
-        For Each item In {editor.ColourToolStripMenuItem, editor.TextColourToolStripMenuItem}
+    Sub TextColourInEitherMenuAndTheRightClickMenuColoursTheWholeTextAndCancelKeepsIt()
+        For Each item In {editor.ColourToolStripMenuItem, editor.TextColourToolStripMenuItem, editor.TextColourToolStripMenuItem1}
             editor.maintextbox.ForeColor = Color.Black
             Answer("OK", Sub(d) DialogOf(Of ColorDialog)(d).Color = Color.Red)
             item.PerformClick()
