@@ -364,6 +364,21 @@ Partial Public Class maineditor
         Loop While at >= first
     End Sub
 
+    ''' <summary>
+    ''' Like Bullet point, alignment applies to the paragraphs in the selection or at the caret.
+    ''' </summary>
+    Private Sub LeftToolStripMenuItem2_Click(sender As System.Object, e As System.EventArgs) Handles LeftToolStripMenuItem2.Click, LeftToolStripMenuItem3.Click
+        maintextbox.SelectionAlignment = HorizontalAlignment.Left
+    End Sub
+
+    Private Sub CentreToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CentreToolStripMenuItem.Click, CentreToolStripMenuItem1.Click
+        maintextbox.SelectionAlignment = HorizontalAlignment.Center
+    End Sub
+
+    Private Sub RightToolStripMenuItem2_Click(sender As System.Object, e As System.EventArgs) Handles RightToolStripMenuItem2.Click, RightToolStripMenuItem3.Click
+        maintextbox.SelectionAlignment = HorizontalAlignment.Right
+    End Sub
+
     Private Sub RffToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
 
     End Sub

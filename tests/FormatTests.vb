@@ -33,4 +33,20 @@ Public Class FormatTests
             Assert.Equal(Color.Yellow.ToArgb(), editor.maintextbox.BackColor.ToArgb())
         Next
     End Sub
+
+    <Fact>
+    Sub TextAlignmentInEitherMenuAlignsTheParagraphOfTheCaret()
+        Dim box = editor.maintextbox
+        box.Text = "first" & vbLf & "second"
+        box.Select(8, 0)
+        editor.CentreToolStripMenuItem.PerformClick()
+        Assert.Equal(HorizontalAlignment.Center, box.SelectionAlignment)
+        editor.RightToolStripMenuItem3.PerformClick()
+        Assert.Equal(HorizontalAlignment.Right, box.SelectionAlignment)
+        box.Select(0, 0)
+        Assert.Equal(HorizontalAlignment.Left, box.SelectionAlignment)
+        box.Select(8, 0)
+        editor.LeftToolStripMenuItem3.PerformClick()
+        Assert.Equal(HorizontalAlignment.Left, box.SelectionAlignment)
+    End Sub
 End Class
