@@ -379,6 +379,19 @@ Partial Public Class maineditor
         maintextbox.SelectionAlignment = HorizontalAlignment.Right
     End Sub
 
+    ''' <summary>
+    ''' Speaks the whole text of the box, the way the timestables window speaks its table.
+    ''' </summary>
+    Private Sub ReadTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ReadTextToolStripMenuItem.Click, ReadOutLoadToolStripMenuItem.Click
+        Dim voice As Object
+        voice = CreateObject("sapi.spvoice")
+        voice.speak(maintextbox.Text)
+    End Sub
+
+    Private Sub TimestablesToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles TimestablesToolStripMenuItem.Click, ReadTimestablesToolStripMenuItem.Click
+        timestables.Show()
+    End Sub
+
     Private Sub RffToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
 
     End Sub

@@ -17,7 +17,7 @@ Public Class timestables
 
         For count = 1 To 12
             ' Each Speak call blocks until spoken, freezing the form for all twelve lines.
-            voice.speak(Heading & " times " & count & "equals " & Heading * count)
+            voice.speak(Heading & " times " & count & " equals " & Heading * count)
 
         Next count
 
