@@ -392,6 +392,28 @@ Partial Public Class maineditor
         timestables.Show()
     End Sub
 
+    ''' <summary>
+    ''' Ghost mode makes the editor half see-through. As the theme handlers do, On and Off set the
+    ''' check marks of both menus.
+    ''' </summary>
+    Private Sub ONToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ONToolStripMenuItem.Click, OnToolStripMenuItem1.Click
+        Me.Opacity = 0.5
+
+        ONToolStripMenuItem.Checked = True
+        OffToolStripMenuItem.Checked = False
+        OnToolStripMenuItem1.Checked = True
+        OffToolStripMenuItem1.Checked = False
+    End Sub
+
+    Private Sub OffToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles OffToolStripMenuItem.Click, OffToolStripMenuItem1.Click
+        Me.Opacity = 1
+
+        ONToolStripMenuItem.Checked = False
+        OffToolStripMenuItem.Checked = True
+        OnToolStripMenuItem1.Checked = False
+        OffToolStripMenuItem1.Checked = True
+    End Sub
+
     Private Sub RffToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
 
     End Sub

@@ -66,6 +66,17 @@ Public Class AppearanceTests
     End Sub
 
     <Fact>
+    Sub GhostModeOnAndOffInEitherMenuWithTheCheckMarksInStep()
+        Dim all = {editor.ONToolStripMenuItem, editor.OffToolStripMenuItem, editor.OnToolStripMenuItem1, editor.OffToolStripMenuItem1}
+        editor.ONToolStripMenuItem.PerformClick()
+        Assert.Equal(0.5, editor.Opacity)
+        AssertChecked(all, editor.ONToolStripMenuItem, editor.OnToolStripMenuItem1)
+        editor.OffToolStripMenuItem1.PerformClick()
+        Assert.Equal(1.0, editor.Opacity)
+        AssertChecked(all, editor.OffToolStripMenuItem, editor.OffToolStripMenuItem1)
+    End Sub
+
+    <Fact>
     Sub FullScreenInEitherMenuTogglesBorderlessFullScreenAndBack()
         For Each item In {editor.FullScreenToolStripMenuItem, editor.FullScreenToolStripMenuItem1}
             item.PerformClick()
