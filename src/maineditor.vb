@@ -414,6 +414,10 @@ Partial Public Class maineditor
         OffToolStripMenuItem1.Checked = True
     End Sub
 
+    Private Sub CalculatorToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CalculatorToolStripMenuItem.Click, CalculatorToolStripMenuItem1.Click
+        Process.Start("calc.exe")
+    End Sub
+
     Private Sub RffToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
 
     End Sub
