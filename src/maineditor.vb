@@ -355,13 +355,19 @@ Partial Public Class maineditor
         If maintextbox.SelectionBullet Then Return
         Dim text As String = maintextbox.Text
         Dim first As Integer = maintextbox.SelectionStart
-        Dim at As Integer = first + maintextbox.SelectionLength
+        ' Mono counts each line break twice in SelectionLength, but not in Select or SelectedText.
+        Dim length As Integer = maintextbox.SelectedText.Length
+        Dim at As Integer = first + length
+        Dim bullets As Integer = 0
         Do
             at = If(at = 0, 0, text.LastIndexOf(vbLf, at - 1) + 1)
             maintextbox.Select(at, 0)
             maintextbox.SelectedText = ChrW(8226) & " "
+            bullets += 1
             at -= 1
         Loop While at >= first
+        ' The selection is put back around the text it held.
+        maintextbox.Select(first + 2, length + 2 * (bullets - 1))
     End Sub
 
     ''' <summary>

@@ -56,8 +56,10 @@ Public Class EditTests
         For Each item In {editor.BulletPointToolStripMenuItem, editor.BulletPointToolStripMenuItem1}
             box.Text = "first" & vbLf & "second" & vbLf & "third"
             box.Select(2, 8)
+            Dim selected = box.SelectedText
             item.PerformClick()
             Assert.True(box.SelectionBullet OrElse box.Text = ChrW(8226) & " first" & vbLf & ChrW(8226) & " second" & vbLf & "third")
+            Assert.True(box.SelectionBullet OrElse box.SelectedText = selected.Replace(vbLf, vbLf & ChrW(8226) & " "))
         Next
     End Sub
 End Class
