@@ -12,8 +12,14 @@ Public Class timestables
         Dim count As Integer
 
         Dim Heading As Integer
-        ' Empty or non-numeric text throws here; decimals are rounded, so 2.5 becomes 2.
-        Heading = CInt(Texttime.Text)
+        ' Decimals are rounded, so 2.5 becomes 2. Empty, non-numeric or out-of-range text reads
+        ' nothing and asks for a number instead.
+        Try
+            Heading = CInt(Texttime.Text)
+        Catch ex As Exception
+            MsgBox("Type a number, then press Read.")
+            Exit Sub
+        End Try
 
         For count = 1 To 12
             ' Each Speak call blocks until spoken, freezing the form for all twelve lines.

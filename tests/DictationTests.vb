@@ -36,4 +36,14 @@ Public Class DictationTests
             window.Close()
         Next
     End Sub
+
+    <Fact>
+    Sub ReadWithNoNumberAsksForOneAndSpeaksNothing()
+        Dim window As New timestables()
+        window.Show()
+        Dim asked = False
+        Answer("OK", Sub(m) asked = True)
+        Assert.Empty(Spoken(AddressOf window.readtable.PerformClick))
+        Assert.True(asked)
+    End Sub
 End Class
