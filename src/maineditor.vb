@@ -66,15 +66,14 @@ Partial Public Class maineditor
             dlg.Filter = "rich text files (*.rtf)|*.rtf"
             If dlg.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                 ' LoadFile with only a path reads the file as RTF. A file that is not valid RTF
-                ' throws, the Catch below ends the handler with no message, and the box keeps its
-                ' old contents.
+                ' throws, the Catch below says why, and the box keeps its old contents.
                 ' Mono reads a file that is not RTF as plain text instead of throwing, hence this check.
-                If Not IO.File.ReadAllText(dlg.FileName).StartsWith("{\rtf") Then Exit Sub
+                If Not IO.File.ReadAllText(dlg.FileName).StartsWith("{\rtf") Then Throw New ArgumentException("File format is not valid.")
                 maintextbox.LoadFile(dlg.FileName)
             End If
 
         Catch ex As System.Exception
-
+            MsgBox("The file was not opened: " & ex.Message)
 
         End Try
     End Sub
@@ -95,7 +94,7 @@ Partial Public Class maineditor
             End If
 
         Catch ex As System.Exception
-
+            MsgBox("The file was not saved: " & ex.Message)
 
         End Try
     End Sub
@@ -547,8 +546,8 @@ Partial Public Class maineditor
     End Sub
 
     ''' <summary>
-    ''' On failure, such as a file that is not valid RTF, the exception is swallowed and the editor
-    ''' keeps its current text.
+    ''' On failure, such as a file that is not valid RTF, a message says why and the editor keeps
+    ''' its current text.
     ''' </summary>
     Private Sub OpenToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles OpenToolStripMenuItem1.Click
 
@@ -563,13 +562,14 @@ Partial Public Class maineditor
             If p.ShowDialog = Windows.Forms.DialogResult.OK Then
 
                 ' LoadFile with only a path reads the file as RTF and replaces the whole contents.
-                If Not IO.File.ReadAllText(p.FileName).StartsWith("{\rtf") Then Exit Sub
+                If Not IO.File.ReadAllText(p.FileName).StartsWith("{\rtf") Then Throw New ArgumentException("File format is not valid.")
                 maintextbox.LoadFile(p.FileName)
 
             End If
 
 
         Catch ex As Exception
+            MsgBox("The file was not opened: " & ex.Message)
 
         End Try
 
@@ -592,6 +592,7 @@ Partial Public Class maineditor
 
             End If
         Catch ex As Exception
+            MsgBox("The file was not saved: " & ex.Message)
         End Try
     End Sub
 

@@ -36,12 +36,28 @@ Public Class FileTests
     End Sub
 
     <Fact>
+    Sub SavingWhereNoFileCanBeWrittenSaysSoInEitherMenu()
+        For Each item In {editor.SaveToolStripMenuItem, editor.SaveToolStripMenuItem1}
+            Dim told = False
+            Answer("Save", Sub(d)
+                               TypeFileName(d, "/proc/draft.rtf")
+                               Answer("OK", Sub(m) told = True)
+                           End Sub)
+            item.PerformClick()
+            Assert.True(told)
+        Next
+    End Sub
+
+    <Fact>
     Sub OpeningAFileThatIsNotRtfLeavesTheTextAsItWas()
         Dim plain = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".rtf")
         IO.File.WriteAllText(plain, "only plain text")
         editor.maintextbox.Text = "kept"
         For Each item In {editor.OpenToolStripMenuItem, editor.OpenToolStripMenuItem1}
-            Answer("Open", Sub(d) TypeFileName(d, plain))
+            Answer("Open", Sub(d)
+                               TypeFileName(d, plain)
+                               Answer("OK")
+                           End Sub)
             item.PerformClick()
             Assert.Equal("kept", editor.maintextbox.Text)
         Next
