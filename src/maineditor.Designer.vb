@@ -138,7 +138,7 @@ Partial Class maineditor
         Me.maintextbox = New System.Windows.Forms.RichTextBox
         Me.rightcilcktextbox = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.RedoToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
-        Me.I2orpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.UndoToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator
         Me.CutToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
         Me.CopyToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
@@ -934,7 +934,7 @@ Partial Class maineditor
         '
         'rightcilcktextbox
         '
-        Me.rightcilcktextbox.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RedoToolStripMenuItem2, Me.I2orpToolStripMenuItem, Me.ToolStripSeparator3, Me.CutToolStripMenuItem2, Me.CopyToolStripMenuItem2, Me.PasteToolStripMenuItem2, Me.ToolStripSeparator4, Me.FontToolStripMenuItem1, Me.TextColourToolStripMenuItem1})
+        Me.rightcilcktextbox.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RedoToolStripMenuItem2, Me.UndoToolStripMenuItem2, Me.ToolStripSeparator3, Me.CutToolStripMenuItem2, Me.CopyToolStripMenuItem2, Me.PasteToolStripMenuItem2, Me.ToolStripSeparator4, Me.FontToolStripMenuItem1, Me.TextColourToolStripMenuItem1})
         Me.rightcilcktextbox.Name = "rightcilcktextbox"
         Me.rightcilcktextbox.Size = New System.Drawing.Size(152, 170)
         '
@@ -944,11 +944,11 @@ Partial Class maineditor
         Me.RedoToolStripMenuItem2.Size = New System.Drawing.Size(151, 22)
         Me.RedoToolStripMenuItem2.Text = "Redo"
         '
-        'I2orpToolStripMenuItem
+        'UndoToolStripMenuItem2
         '
-        Me.I2orpToolStripMenuItem.Name = "I2orpToolStripMenuItem"
-        Me.I2orpToolStripMenuItem.Size = New System.Drawing.Size(151, 22)
-        Me.I2orpToolStripMenuItem.Text = "Undo"
+        Me.UndoToolStripMenuItem2.Name = "UndoToolStripMenuItem2"
+        Me.UndoToolStripMenuItem2.Size = New System.Drawing.Size(151, 22)
+        Me.UndoToolStripMenuItem2.Text = "Undo"
         '
         'ToolStripSeparator3
         '

@@ -13,7 +13,7 @@ Partial Public Class maineditor
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
     Public WithEvents maintextbox As System.Windows.Forms.RichTextBox
     Friend WithEvents rightcilcktextbox As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents I2orpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UndoToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents CutToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CopyToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
@@ -107,7 +107,7 @@ Partial Public Class maineditor
         End
     End Sub
 
-    Private Sub UndoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UndoToolStripMenuItem.Click, I2orpToolStripMenuItem.Click
+    Private Sub UndoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UndoToolStripMenuItem.Click, UndoToolStripMenuItem2.Click
         maintextbox.Undo()
     End Sub
 

@@ -6,7 +6,7 @@ Public Class EditTests
         Dim box = editor.maintextbox
         For Each items In {New ToolStripMenuItem() {editor.UndoToolStripMenuItem, editor.RedoToolStripMenuItem},
                            New ToolStripMenuItem() {editor.UndoToolStripMenuItem1, editor.RedoToolStripMenuItem1},
-                           New ToolStripMenuItem() {editor.I2orpToolStripMenuItem, editor.RedoToolStripMenuItem2}}
+                           New ToolStripMenuItem() {editor.UndoToolStripMenuItem2, editor.RedoToolStripMenuItem2}}
             box.Clear()
             box.ClearUndo()
             box.SelectedText = "typed"
