@@ -71,7 +71,7 @@ Partial Class maineditor
         Me.BlackToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.BlueToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.GreenToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
-        Me.WjiteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.WindowsNativeToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.CustomToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.GhostModeToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.OnToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
@@ -447,7 +447,7 @@ Partial Class maineditor
         '
         'ColourSchemeToolStripMenuItem1
         '
-        Me.ColourSchemeToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BlackToolStripMenuItem, Me.BlueToolStripMenuItem1, Me.GreenToolStripMenuItem1, Me.WjiteToolStripMenuItem, Me.CustomToolStripMenuItem1})
+        Me.ColourSchemeToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BlackToolStripMenuItem, Me.BlueToolStripMenuItem1, Me.GreenToolStripMenuItem1, Me.WindowsNativeToolStripMenuItem1, Me.CustomToolStripMenuItem1})
         Me.ColourSchemeToolStripMenuItem1.Name = "ColourSchemeToolStripMenuItem1"
         Me.ColourSchemeToolStripMenuItem1.Size = New System.Drawing.Size(161, 22)
         Me.ColourSchemeToolStripMenuItem1.Text = "Colour scheme"
@@ -472,11 +472,11 @@ Partial Class maineditor
         Me.GreenToolStripMenuItem1.Size = New System.Drawing.Size(158, 22)
         Me.GreenToolStripMenuItem1.Text = "Green"
         '
-        'WjiteToolStripMenuItem
+        'WindowsNativeToolStripMenuItem1
         '
-        Me.WjiteToolStripMenuItem.Name = "WjiteToolStripMenuItem"
-        Me.WjiteToolStripMenuItem.Size = New System.Drawing.Size(158, 22)
-        Me.WjiteToolStripMenuItem.Text = "Windows native"
+        Me.WindowsNativeToolStripMenuItem1.Name = "WindowsNativeToolStripMenuItem1"
+        Me.WindowsNativeToolStripMenuItem1.Size = New System.Drawing.Size(158, 22)
+        Me.WindowsNativeToolStripMenuItem1.Text = "Windows native"
         '
         'CustomToolStripMenuItem1
         '
@@ -1080,7 +1080,7 @@ Partial Class maineditor
     Friend WithEvents BlackToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BlueToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GreenToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents WjiteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WindowsNativeToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpAndSupportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FullScreenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

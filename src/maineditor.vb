@@ -496,8 +496,8 @@ Partial Public Class maineditor
         DictationToolStripMenuItem.ForeColor = Color.White
 
         ' Theme check marks come in pairs, one item in each menu: BlackDefault/Black, Blue/Blue1,
-        ' Green/Green1, WindowsNative/Wjite and Custom/Custom1. Each theme handler sets all ten,
-        ' so exactly one pair stays checked. A new theme item has to be added to every one of
+        ' Green/Green1, WindowsNative/WindowsNative1 and Custom/Custom1. Each theme handler sets all
+        ' ten, so exactly one pair stays checked. A new theme item has to be added to every one of
         ' these lists.
         BlackDefaultToolStripMenuItem.Checked = False
         BlueToolStripMenuItem.Checked = True
@@ -506,7 +506,7 @@ Partial Public Class maineditor
         BlackToolStripMenuItem.Checked = False
         BlueToolStripMenuItem1.Checked = True
         GreenToolStripMenuItem1.Checked = False
-        WjiteToolStripMenuItem.Checked = False
+        WindowsNativeToolStripMenuItem1.Checked = False
         CustomToolStripMenuItem.Checked = False
         CustomToolStripMenuItem1.Checked = False
 
@@ -539,7 +539,7 @@ Partial Public Class maineditor
         BlackToolStripMenuItem.Checked = False
         BlueToolStripMenuItem1.Checked = False
         GreenToolStripMenuItem1.Checked = True
-        WjiteToolStripMenuItem.Checked = False
+        WindowsNativeToolStripMenuItem1.Checked = False
         CustomToolStripMenuItem.Checked = False
         CustomToolStripMenuItem1.Checked = False
 
@@ -886,7 +886,7 @@ Partial Public Class maineditor
         BlackToolStripMenuItem.Checked = True
         BlueToolStripMenuItem1.Checked = False
         GreenToolStripMenuItem1.Checked = False
-        WjiteToolStripMenuItem.Checked = False
+        WindowsNativeToolStripMenuItem1.Checked = False
         CustomToolStripMenuItem.Checked = False
         CustomToolStripMenuItem1.Checked = False
 
@@ -927,7 +927,7 @@ Partial Public Class maineditor
         BlackToolStripMenuItem.Checked = False
         BlueToolStripMenuItem1.Checked = False
         GreenToolStripMenuItem1.Checked = False
-        WjiteToolStripMenuItem.Checked = False
+        WindowsNativeToolStripMenuItem1.Checked = False
         CustomToolStripMenuItem.Checked = True
         CustomToolStripMenuItem1.Checked = True
 
@@ -959,7 +959,7 @@ Partial Public Class maineditor
         BlackToolStripMenuItem.Checked = False
         BlueToolStripMenuItem1.Checked = False
         GreenToolStripMenuItem1.Checked = True
-        WjiteToolStripMenuItem.Checked = False
+        WindowsNativeToolStripMenuItem1.Checked = False
         CustomToolStripMenuItem.Checked = False
         CustomToolStripMenuItem1.Checked = False
 
@@ -969,7 +969,7 @@ Partial Public Class maineditor
     ''' WhiteSmoke rather than White sets this theme apart from the plain White handler, and dark
     ''' text keeps the items readable on it.
     ''' </summary>
-    Private Sub WjiteToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles WjiteToolStripMenuItem.Click
+    Private Sub WindowsNativeToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles WindowsNativeToolStripMenuItem1.Click
 
         Standardmenu.BackColor = Color.WhiteSmoke
         Standardmenu.ForeColor = Color.Black
@@ -994,7 +994,7 @@ Partial Public Class maineditor
         BlackToolStripMenuItem.Checked = False
         BlueToolStripMenuItem1.Checked = False
         GreenToolStripMenuItem1.Checked = False
-        WjiteToolStripMenuItem.Checked = True
+        WindowsNativeToolStripMenuItem1.Checked = True
         CustomToolStripMenuItem.Checked = False
         CustomToolStripMenuItem1.Checked = False
 
@@ -1031,7 +1031,7 @@ Partial Public Class maineditor
         BlackToolStripMenuItem.Checked = True
         BlueToolStripMenuItem1.Checked = False
         GreenToolStripMenuItem1.Checked = False
-        WjiteToolStripMenuItem.Checked = False
+        WindowsNativeToolStripMenuItem1.Checked = False
         CustomToolStripMenuItem.Checked = False
         CustomToolStripMenuItem1.Checked = False
 
@@ -1063,15 +1063,15 @@ Partial Public Class maineditor
         BlackToolStripMenuItem.Checked = False
         BlueToolStripMenuItem1.Checked = True
         GreenToolStripMenuItem1.Checked = False
-        WjiteToolStripMenuItem.Checked = False
+        WindowsNativeToolStripMenuItem1.Checked = False
         CustomToolStripMenuItem.Checked = False
         CustomToolStripMenuItem1.Checked = False
 
     End Sub
 
     ''' <summary>
-    ''' Matches WjiteToolStripMenuItem_Click and checks the same pair, so either item gives the same
-    ''' look.
+    ''' Matches WindowsNativeToolStripMenuItem1_Click and checks the same pair, so either item gives
+    ''' the same look.
     ''' </summary>
     Private Sub WindowsNativeToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles WindowsNativeToolStripMenuItem.Click
 
@@ -1097,7 +1097,7 @@ Partial Public Class maineditor
         BlackToolStripMenuItem.Checked = False
         BlueToolStripMenuItem1.Checked = False
         GreenToolStripMenuItem1.Checked = False
-        WjiteToolStripMenuItem.Checked = True
+        WindowsNativeToolStripMenuItem1.Checked = True
         CustomToolStripMenuItem.Checked = False
         CustomToolStripMenuItem1.Checked = False
 
@@ -1134,7 +1134,7 @@ Partial Public Class maineditor
         BlackToolStripMenuItem.Checked = False
         BlueToolStripMenuItem1.Checked = False
         GreenToolStripMenuItem1.Checked = False
-        WjiteToolStripMenuItem.Checked = False
+        WindowsNativeToolStripMenuItem1.Checked = False
         CustomToolStripMenuItem.Checked = True
         CustomToolStripMenuItem1.Checked = True
 

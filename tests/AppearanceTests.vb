@@ -38,7 +38,7 @@ Public Class AppearanceTests
     <Fact>
     Sub ColourSchemeInEitherMenuColoursBothMenusAndTheStatusBarWithTheCheckMarksInStep()
         Dim standard = {editor.BlackDefaultToolStripMenuItem, editor.BlueToolStripMenuItem, editor.GreenToolStripMenuItem, editor.WindowsNativeToolStripMenuItem, editor.CustomToolStripMenuItem}
-        Dim classic = {editor.BlackToolStripMenuItem, editor.BlueToolStripMenuItem1, editor.GreenToolStripMenuItem1, editor.WjiteToolStripMenuItem, editor.CustomToolStripMenuItem1}
+        Dim classic = {editor.BlackToolStripMenuItem, editor.BlueToolStripMenuItem1, editor.GreenToolStripMenuItem1, editor.WindowsNativeToolStripMenuItem1, editor.CustomToolStripMenuItem1}
         Dim all = standard.Concat(classic).ToArray()
         Dim colours = {Color.Black, Color.Blue, Color.Green, Color.WhiteSmoke}
         For Each menu In {standard, classic}
