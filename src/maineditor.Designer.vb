@@ -55,7 +55,7 @@ Partial Class maineditor
         Me.LeftToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
         Me.CentreToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.RightToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
-        Me.DicktationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.DictationToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.ReadTextToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.TimestablesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ApperanceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -191,7 +191,7 @@ Partial Class maineditor
         '
         'DToolStripMenuItem
         '
-        Me.DToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.EditToolStripMenuItem, Me.InsertToolStripMenuItem, Me.FormatToolStripMenuItem, Me.ToolsToolStripMenuItem, Me.DicktationToolStripMenuItem, Me.ApperanceToolStripMenuItem, Me.HelpAndSupportToolStripMenuItem, Me.FullScreenToolStripMenuItem})
+        Me.DToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.EditToolStripMenuItem, Me.InsertToolStripMenuItem, Me.FormatToolStripMenuItem, Me.ToolsToolStripMenuItem, Me.DictationToolStripMenuItem1, Me.ApperanceToolStripMenuItem, Me.HelpAndSupportToolStripMenuItem, Me.FullScreenToolStripMenuItem})
         Me.DToolStripMenuItem.Image = CType(resources.GetObject("DToolStripMenuItem.Image"), System.Drawing.Image)
         Me.DToolStripMenuItem.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.DToolStripMenuItem.Name = "DToolStripMenuItem"
@@ -364,12 +364,12 @@ Partial Class maineditor
         Me.RightToolStripMenuItem2.Size = New System.Drawing.Size(109, 22)
         Me.RightToolStripMenuItem2.Text = "Right"
         '
-        'DicktationToolStripMenuItem
+        'DictationToolStripMenuItem1
         '
-        Me.DicktationToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ReadTextToolStripMenuItem, Me.TimestablesToolStripMenuItem})
-        Me.DicktationToolStripMenuItem.Name = "DicktationToolStripMenuItem"
-        Me.DicktationToolStripMenuItem.Size = New System.Drawing.Size(156, 22)
-        Me.DicktationToolStripMenuItem.Text = "Dictation "
+        Me.DictationToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ReadTextToolStripMenuItem, Me.TimestablesToolStripMenuItem})
+        Me.DictationToolStripMenuItem1.Name = "DictationToolStripMenuItem1"
+        Me.DictationToolStripMenuItem1.Size = New System.Drawing.Size(156, 22)
+        Me.DictationToolStripMenuItem1.Text = "Dictation "
         '
         'ReadTextToolStripMenuItem
         '

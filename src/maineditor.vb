@@ -1,7 +1,7 @@
 Partial Public Class maineditor
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents DicktationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DictationToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ReadTextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DictationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ReadOutLoadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
