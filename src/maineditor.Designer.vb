@@ -136,7 +136,7 @@ Partial Class maineditor
         Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip
         Me.maintextbox = New System.Windows.Forms.RichTextBox
-        Me.rightcilcktextbox = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.rightclicktextbox = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.RedoToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
         Me.UndoToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator
@@ -155,7 +155,7 @@ Partial Class maineditor
         Me.classicmenu.SuspendLayout()
         Me.rightclickclassic.SuspendLayout()
         Me.StatusStrip1.SuspendLayout()
-        Me.rightcilcktextbox.SuspendLayout()
+        Me.rightclicktextbox.SuspendLayout()
         Me.SuspendLayout()
         '
         'Standardmenu
@@ -919,7 +919,7 @@ Partial Class maineditor
         Me.maintextbox.AcceptsTab = True
         Me.maintextbox.AutoWordSelection = True
         Me.maintextbox.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.maintextbox.ContextMenuStrip = Me.rightcilcktextbox
+        Me.maintextbox.ContextMenuStrip = Me.rightclicktextbox
         Me.maintextbox.Dock = System.Windows.Forms.DockStyle.Fill
         Me.maintextbox.EnableAutoDragDrop = True
         Me.maintextbox.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -932,11 +932,11 @@ Partial Class maineditor
         Me.maintextbox.TabIndex = 4
         Me.maintextbox.Text = resources.GetString("maintextbox.Text")
         '
-        'rightcilcktextbox
+        'rightclicktextbox
         '
-        Me.rightcilcktextbox.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RedoToolStripMenuItem2, Me.UndoToolStripMenuItem2, Me.ToolStripSeparator3, Me.CutToolStripMenuItem2, Me.CopyToolStripMenuItem2, Me.PasteToolStripMenuItem2, Me.ToolStripSeparator4, Me.FontToolStripMenuItem1, Me.TextColourToolStripMenuItem1})
-        Me.rightcilcktextbox.Name = "rightcilcktextbox"
-        Me.rightcilcktextbox.Size = New System.Drawing.Size(152, 170)
+        Me.rightclicktextbox.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RedoToolStripMenuItem2, Me.UndoToolStripMenuItem2, Me.ToolStripSeparator3, Me.CutToolStripMenuItem2, Me.CopyToolStripMenuItem2, Me.PasteToolStripMenuItem2, Me.ToolStripSeparator4, Me.FontToolStripMenuItem1, Me.TextColourToolStripMenuItem1})
+        Me.rightclicktextbox.Name = "rightclicktextbox"
+        Me.rightclicktextbox.Size = New System.Drawing.Size(152, 170)
         '
         'RedoToolStripMenuItem2
         '
@@ -1040,7 +1040,7 @@ Partial Class maineditor
         Me.rightclickclassic.ResumeLayout(False)
         Me.StatusStrip1.ResumeLayout(False)
         Me.StatusStrip1.PerformLayout()
-        Me.rightcilcktextbox.ResumeLayout(False)
+        Me.rightclicktextbox.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

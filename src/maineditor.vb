@@ -12,7 +12,7 @@ Partial Public Class maineditor
     Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
     Public WithEvents maintextbox As System.Windows.Forms.RichTextBox
-    Friend WithEvents rightcilcktextbox As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents rightclicktextbox As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents UndoToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents CutToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
