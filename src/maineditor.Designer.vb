@@ -58,7 +58,7 @@ Partial Class maineditor
         Me.DictationToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.ReadTextToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.TimestablesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ApperanceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AppearanceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolbarPositionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.TopToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.LeftToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -113,7 +113,7 @@ Partial Class maineditor
         Me.DictationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ReadOutLoadToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ReadTimestablesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ApperanceToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.AppearanceToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuBarPositionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.TopToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.LeftToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
@@ -191,7 +191,7 @@ Partial Class maineditor
         '
         'DToolStripMenuItem
         '
-        Me.DToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.EditToolStripMenuItem, Me.InsertToolStripMenuItem, Me.FormatToolStripMenuItem, Me.ToolsToolStripMenuItem, Me.DictationToolStripMenuItem1, Me.ApperanceToolStripMenuItem, Me.HelpAndSupportToolStripMenuItem, Me.FullScreenToolStripMenuItem})
+        Me.DToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.EditToolStripMenuItem, Me.InsertToolStripMenuItem, Me.FormatToolStripMenuItem, Me.ToolsToolStripMenuItem, Me.DictationToolStripMenuItem1, Me.AppearanceToolStripMenuItem, Me.HelpAndSupportToolStripMenuItem, Me.FullScreenToolStripMenuItem})
         Me.DToolStripMenuItem.Image = CType(resources.GetObject("DToolStripMenuItem.Image"), System.Drawing.Image)
         Me.DToolStripMenuItem.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.DToolStripMenuItem.Name = "DToolStripMenuItem"
@@ -384,12 +384,12 @@ Partial Class maineditor
         Me.TimestablesToolStripMenuItem.Size = New System.Drawing.Size(189, 22)
         Me.TimestablesToolStripMenuItem.Text = "Read timestables..."
         '
-        'ApperanceToolStripMenuItem
+        'AppearanceToolStripMenuItem
         '
-        Me.ApperanceToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolbarPositionToolStripMenuItem, Me.ToolbarModeToolStripMenuItem, Me.ColourSchemeToolStripMenuItem1, Me.GhostModeToolStripMenuItem1})
-        Me.ApperanceToolStripMenuItem.Name = "ApperanceToolStripMenuItem"
-        Me.ApperanceToolStripMenuItem.Size = New System.Drawing.Size(156, 22)
-        Me.ApperanceToolStripMenuItem.Text = "Appearance "
+        Me.AppearanceToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolbarPositionToolStripMenuItem, Me.ToolbarModeToolStripMenuItem, Me.ColourSchemeToolStripMenuItem1, Me.GhostModeToolStripMenuItem1})
+        Me.AppearanceToolStripMenuItem.Name = "AppearanceToolStripMenuItem"
+        Me.AppearanceToolStripMenuItem.Size = New System.Drawing.Size(156, 22)
+        Me.AppearanceToolStripMenuItem.Text = "Appearance "
         '
         'ToolbarPositionToolStripMenuItem
         '
@@ -529,7 +529,7 @@ Partial Class maineditor
         '
         Me.classicmenu.BackColor = System.Drawing.Color.Black
         Me.classicmenu.ContextMenuStrip = Me.rightclickclassic
-        Me.classicmenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem1, Me.EditToolStripMenuItem1, Me.InsertToolStripMenuItem1, Me.FormatToolStripMenuItem1, Me.ToolsToolStripMenuItem1, Me.DictationToolStripMenuItem, Me.ApperanceToolStripMenuItem1, Me.HelpToolStripMenuItem})
+        Me.classicmenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem1, Me.EditToolStripMenuItem1, Me.InsertToolStripMenuItem1, Me.FormatToolStripMenuItem1, Me.ToolsToolStripMenuItem1, Me.DictationToolStripMenuItem, Me.AppearanceToolStripMenuItem1, Me.HelpToolStripMenuItem})
         Me.classicmenu.Location = New System.Drawing.Point(0, 0)
         Me.classicmenu.Name = "classicmenu"
         Me.classicmenu.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
@@ -759,13 +759,13 @@ Partial Class maineditor
         Me.ReadTimestablesToolStripMenuItem.Size = New System.Drawing.Size(189, 22)
         Me.ReadTimestablesToolStripMenuItem.Text = "Read timestables..."
         '
-        'ApperanceToolStripMenuItem1
+        'AppearanceToolStripMenuItem1
         '
-        Me.ApperanceToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuBarPositionToolStripMenuItem, Me.ModeToolStripMenuItem, Me.ColourSchemeToolStripMenuItem, Me.GhostModeToolStripMenuItem})
-        Me.ApperanceToolStripMenuItem1.ForeColor = System.Drawing.Color.WhiteSmoke
-        Me.ApperanceToolStripMenuItem1.Name = "ApperanceToolStripMenuItem1"
-        Me.ApperanceToolStripMenuItem1.Size = New System.Drawing.Size(85, 20)
-        Me.ApperanceToolStripMenuItem1.Text = "Appearance "
+        Me.AppearanceToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuBarPositionToolStripMenuItem, Me.ModeToolStripMenuItem, Me.ColourSchemeToolStripMenuItem, Me.GhostModeToolStripMenuItem})
+        Me.AppearanceToolStripMenuItem1.ForeColor = System.Drawing.Color.WhiteSmoke
+        Me.AppearanceToolStripMenuItem1.Name = "AppearanceToolStripMenuItem1"
+        Me.AppearanceToolStripMenuItem1.Size = New System.Drawing.Size(85, 20)
+        Me.AppearanceToolStripMenuItem1.Text = "Appearance "
         '
         'MenuBarPositionToolStripMenuItem
         '
@@ -1070,7 +1070,7 @@ Partial Class maineditor
     Friend WithEvents FontToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ColourToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BackgroundColourToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ApperanceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AppearanceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolbarPositionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TopToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LeftToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -1091,7 +1091,7 @@ Partial Class maineditor
     Friend WithEvents InsertToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FormatToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ApperanceToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AppearanceToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuBarPositionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ColourSchemeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TopToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem

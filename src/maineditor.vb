@@ -491,7 +491,7 @@ Partial Public Class maineditor
 
         EditToolStripMenuItem1.ForeColor = Color.White
         FormatToolStripMenuItem1.ForeColor = Color.White
-        ApperanceToolStripMenuItem1.ForeColor = Color.White
+        AppearanceToolStripMenuItem1.ForeColor = Color.White
         HelpToolStripMenuItem.ForeColor = Color.White
         DictationToolStripMenuItem.ForeColor = Color.White
 
@@ -528,7 +528,7 @@ Partial Public Class maineditor
         InsertToolStripMenuItem1.ForeColor = Color.White
         EditToolStripMenuItem1.ForeColor = Color.White
         FormatToolStripMenuItem1.ForeColor = Color.White
-        ApperanceToolStripMenuItem1.ForeColor = Color.White
+        AppearanceToolStripMenuItem1.ForeColor = Color.White
         HelpToolStripMenuItem.ForeColor = Color.White
         DictationToolStripMenuItem.ForeColor = Color.White
 
@@ -874,7 +874,7 @@ Partial Public Class maineditor
         InsertToolStripMenuItem1.ForeColor = Color.White
         EditToolStripMenuItem1.ForeColor = Color.White
         FormatToolStripMenuItem1.ForeColor = Color.White
-        ApperanceToolStripMenuItem1.ForeColor = Color.White
+        AppearanceToolStripMenuItem1.ForeColor = Color.White
         ToolsToolStripMenuItem1.ForeColor = Color.White
         HelpToolStripMenuItem.ForeColor = Color.White
         DictationToolStripMenuItem.ForeColor = Color.White
@@ -948,7 +948,7 @@ Partial Public Class maineditor
         InsertToolStripMenuItem1.ForeColor = Color.White
         EditToolStripMenuItem1.ForeColor = Color.White
         FormatToolStripMenuItem1.ForeColor = Color.White
-        ApperanceToolStripMenuItem1.ForeColor = Color.White
+        AppearanceToolStripMenuItem1.ForeColor = Color.White
         HelpToolStripMenuItem.ForeColor = Color.White
         DictationToolStripMenuItem.ForeColor = Color.White
 
@@ -983,7 +983,7 @@ Partial Public Class maineditor
         InsertToolStripMenuItem1.ForeColor = Color.Black
         EditToolStripMenuItem1.ForeColor = Color.Black
         FormatToolStripMenuItem1.ForeColor = Color.Black
-        ApperanceToolStripMenuItem1.ForeColor = Color.Black
+        AppearanceToolStripMenuItem1.ForeColor = Color.Black
         HelpToolStripMenuItem.ForeColor = Color.Black
         DictationToolStripMenuItem.ForeColor = Color.Black
 
@@ -1020,7 +1020,7 @@ Partial Public Class maineditor
         InsertToolStripMenuItem1.ForeColor = Color.White
         EditToolStripMenuItem1.ForeColor = Color.White
         FormatToolStripMenuItem1.ForeColor = Color.White
-        ApperanceToolStripMenuItem1.ForeColor = Color.White
+        AppearanceToolStripMenuItem1.ForeColor = Color.White
         HelpToolStripMenuItem.ForeColor = Color.White
         DictationToolStripMenuItem.ForeColor = Color.White
 
@@ -1052,7 +1052,7 @@ Partial Public Class maineditor
         InsertToolStripMenuItem1.ForeColor = Color.White
         EditToolStripMenuItem1.ForeColor = Color.White
         FormatToolStripMenuItem1.ForeColor = Color.White
-        ApperanceToolStripMenuItem1.ForeColor = Color.White
+        AppearanceToolStripMenuItem1.ForeColor = Color.White
         DictationToolStripMenuItem.ForeColor = Color.White
         HelpToolStripMenuItem.ForeColor = Color.White
 
@@ -1086,7 +1086,7 @@ Partial Public Class maineditor
         InsertToolStripMenuItem1.ForeColor = Color.Black
         EditToolStripMenuItem1.ForeColor = Color.Black
         FormatToolStripMenuItem1.ForeColor = Color.Black
-        ApperanceToolStripMenuItem1.ForeColor = Color.Black
+        AppearanceToolStripMenuItem1.ForeColor = Color.Black
         HelpToolStripMenuItem.ForeColor = Color.Black
         DictationToolStripMenuItem.ForeColor = Color.Black
 
