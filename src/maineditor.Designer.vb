@@ -28,7 +28,7 @@ Partial Class maineditor
         Me.Rightclicknorm = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.StandardToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
         Me.ClassicToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
-        Me.DToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuButtonToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.NewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.OpenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -162,7 +162,7 @@ Partial Class maineditor
         '
         Me.Standardmenu.BackColor = System.Drawing.Color.Black
         Me.Standardmenu.ContextMenuStrip = Me.Rightclicknorm
-        Me.Standardmenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DToolStripMenuItem})
+        Me.Standardmenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuButtonToolStripMenuItem})
         Me.Standardmenu.Location = New System.Drawing.Point(0, 24)
         Me.Standardmenu.Name = "Standardmenu"
         Me.Standardmenu.Size = New System.Drawing.Size(809, 38)
@@ -189,13 +189,13 @@ Partial Class maineditor
         Me.ClassicToolStripMenuItem2.Size = New System.Drawing.Size(121, 22)
         Me.ClassicToolStripMenuItem2.Text = "Classic"
         '
-        'DToolStripMenuItem
+        'MenuButtonToolStripMenuItem
         '
-        Me.DToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.EditToolStripMenuItem, Me.InsertToolStripMenuItem, Me.FormatToolStripMenuItem, Me.ToolsToolStripMenuItem, Me.DictationToolStripMenuItem1, Me.AppearanceToolStripMenuItem, Me.HelpAndSupportToolStripMenuItem, Me.FullScreenToolStripMenuItem})
-        Me.DToolStripMenuItem.Image = CType(resources.GetObject("DToolStripMenuItem.Image"), System.Drawing.Image)
-        Me.DToolStripMenuItem.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
-        Me.DToolStripMenuItem.Name = "DToolStripMenuItem"
-        Me.DToolStripMenuItem.Size = New System.Drawing.Size(112, 34)
+        Me.MenuButtonToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.EditToolStripMenuItem, Me.InsertToolStripMenuItem, Me.FormatToolStripMenuItem, Me.ToolsToolStripMenuItem, Me.DictationToolStripMenuItem1, Me.AppearanceToolStripMenuItem, Me.HelpAndSupportToolStripMenuItem, Me.FullScreenToolStripMenuItem})
+        Me.MenuButtonToolStripMenuItem.Image = CType(resources.GetObject("MenuButtonToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.MenuButtonToolStripMenuItem.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.MenuButtonToolStripMenuItem.Name = "MenuButtonToolStripMenuItem"
+        Me.MenuButtonToolStripMenuItem.Size = New System.Drawing.Size(112, 34)
         '
         'FileToolStripMenuItem
         '
@@ -1047,7 +1047,7 @@ Partial Class maineditor
     End Sub
 
     Friend WithEvents Standardmenu As System.Windows.Forms.MenuStrip
-    Friend WithEvents DToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuButtonToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OpenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

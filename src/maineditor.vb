@@ -290,7 +290,7 @@ Partial Public Class maineditor
 
     End Sub
 
-    Private Sub DToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DToolStripMenuItem.Click
+    Private Sub MenuButtonToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles MenuButtonToolStripMenuItem.Click
 
 
     End Sub
