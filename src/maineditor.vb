@@ -41,7 +41,7 @@ Partial Public Class maineditor
     Friend WithEvents ToolsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CalculatorToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub maineditor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 
@@ -276,7 +276,7 @@ Partial Public Class maineditor
         Standardmenu.Dock = DockStyle.Right
     End Sub
 
-    Private Sub RichTextBox1_TextChanged(sender As System.Object, e As System.EventArgs) Handles maintextbox.TextChanged
+    Private Sub maintextbox_TextChanged(sender As System.Object, e As System.EventArgs) Handles maintextbox.TextChanged
 
     End Sub
 
