@@ -11,11 +11,11 @@ Public Class timestables
 
         Dim count As Integer
 
-        Dim Heading As Integer
+        Dim number As Integer
         ' Decimals are rounded, so 2.5 becomes 2. Empty, non-numeric or out-of-range text reads
         ' nothing and asks for a number instead.
         Try
-            Heading = CInt(Texttime.Text)
+            number = CInt(Texttime.Text)
         Catch ex As Exception
             MsgBox("Type a number, then press Read.")
             Exit Sub
@@ -23,7 +23,7 @@ Public Class timestables
 
         For count = 1 To 12
             ' Each Speak call blocks until spoken, freezing the form for all twelve lines.
-            voice.speak(Heading & " times " & count & " equals " & Heading * count)
+            voice.speak(number & " times " & count & " equals " & number * count)
 
         Next count
 
