@@ -111,7 +111,7 @@ Partial Class maineditor
         Me.CentreToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.RightToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
         Me.DictationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ReadOutLoadToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ReadOutLoudToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ReadTimestablesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AppearanceToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuBarPositionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -740,18 +740,18 @@ Partial Class maineditor
         'DictationToolStripMenuItem
         '
         Me.DictationToolStripMenuItem.BackColor = System.Drawing.Color.Transparent
-        Me.DictationToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ReadOutLoadToolStripMenuItem, Me.ReadTimestablesToolStripMenuItem})
+        Me.DictationToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ReadOutLoudToolStripMenuItem, Me.ReadTimestablesToolStripMenuItem})
         Me.DictationToolStripMenuItem.ForeColor = System.Drawing.Color.WhiteSmoke
         Me.DictationToolStripMenuItem.Name = "DictationToolStripMenuItem"
         Me.DictationToolStripMenuItem.Size = New System.Drawing.Size(70, 20)
         Me.DictationToolStripMenuItem.Text = "Dictation "
         '
-        'ReadOutLoadToolStripMenuItem
+        'ReadOutLoudToolStripMenuItem
         '
-        Me.ReadOutLoadToolStripMenuItem.Name = "ReadOutLoadToolStripMenuItem"
-        Me.ReadOutLoadToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.D), System.Windows.Forms.Keys)
-        Me.ReadOutLoadToolStripMenuItem.Size = New System.Drawing.Size(189, 22)
-        Me.ReadOutLoadToolStripMenuItem.Text = "Read out load"
+        Me.ReadOutLoudToolStripMenuItem.Name = "ReadOutLoudToolStripMenuItem"
+        Me.ReadOutLoudToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.D), System.Windows.Forms.Keys)
+        Me.ReadOutLoudToolStripMenuItem.Size = New System.Drawing.Size(189, 22)
+        Me.ReadOutLoudToolStripMenuItem.Text = "Read out load"
         '
         'ReadTimestablesToolStripMenuItem
         '

@@ -4,7 +4,7 @@ Partial Public Class maineditor
     Friend WithEvents DictationToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ReadTextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DictationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ReadOutLoadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReadOutLoudToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TextAlignmentToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LeftToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CentreToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
@@ -387,7 +387,7 @@ Partial Public Class maineditor
     ''' <summary>
     ''' Speaks the whole text of the box, the way the timestables window speaks its table.
     ''' </summary>
-    Private Sub ReadTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ReadTextToolStripMenuItem.Click, ReadOutLoadToolStripMenuItem.Click
+    Private Sub ReadTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ReadTextToolStripMenuItem.Click, ReadOutLoudToolStripMenuItem.Click
         Dim voice As Object
         voice = CreateObject("sapi.spvoice")
         voice.speak(maintextbox.Text)

@@ -15,9 +15,9 @@ Public Class DictationTests
     End Function
 
     <Fact>
-    Sub ReadOutLoadInEitherMenuSpeaksTheTextOfTheBox()
+    Sub ReadOutLoudInEitherMenuSpeaksTheTextOfTheBox()
         editor.maintextbox.Text = "Hello there"
-        For Each item In {editor.ReadTextToolStripMenuItem, editor.ReadOutLoadToolStripMenuItem}
+        For Each item In {editor.ReadTextToolStripMenuItem, editor.ReadOutLoudToolStripMenuItem}
             Assert.Equal({"Hello there"}, Spoken(AddressOf item.PerformClick))
         Next
     End Sub
